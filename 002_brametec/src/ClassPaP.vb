@@ -29,16 +29,35 @@ Public Class ClassPaP
     ''' </summary>
     <Autodesk.AutoCAD.Runtime.CommandMethod("KDR", Autodesk.AutoCAD.Runtime.CommandFlags.Session)> _
     Public Sub showPrintMany()
+        Autodesk.AutoCAD.ApplicationServices.Application.ShowModalDialog(New Form1)
     End Sub
 #Region "DiskID and CPUID and MD5"
     Public Function GetDiskModel() As String
+        For Each mo As ManagementObject In New ManagementClass("Win32_DiskDrive").GetInstances()
+            Return mo("Model").ToString.Trim
+        Next
     End Function
     Public Function GetDiskID() As String
-
+        For Each mo As ManagementObject In New ManagementClass("Win32_DiskDrive").GetInstances()
+            Return mo("SerialNumber").ToString.Trim
+        Next
     End Function
     Public Function GetCpuID() As String
+        For Each mo As ManagementObject In New ManagementClass("Win32_Processor").GetInstances()
+            Return mo("ProcessorId").ToString.Trim
+        Next
     End Function
+    ''' <summary>
+    ''' Lower-case hex MD5 of the string's bytes in the default encoding: characters 9 to 24 when
+    ''' Code is 16, all 32 when Code is 32.
+    ''' </summary>
     Public Function MD5(ByVal strSource As String, ByVal Code As Short) As String
+        Dim hash As String = ""
+        For Each b As Byte In New MD5CryptoServiceProvider().ComputeHash(System.Text.Encoding.Default.GetBytes(strSource))
+            hash &= b.ToString("x2")
+        Next
+        If Code = 16 Then Return hash.Substring(8, 16)
+        If Code = 32 Then Return hash
     End Function
 #End Region
 #Region "Other Code"

@@ -91,7 +91,7 @@ Public Class Edit
         Using _ent As Entity = ent
             ' Per the remarks, angle is in degrees and is converted before use. Rotation is about
             ' the Z axis through basePt, so it acts in the XY plane.
-            Dim matrix As Matrix3d = Matrix3d.Rotation(Utils.Ang2Rad(angle), Vector3d.ZAxis, basePt)
+            Dim matrix As Matrix3d = Matrix3d.Rotation(Rad2Ang(angle), Vector3d.ZAxis, basePt)
             _ent.TransformBy(matrix)
         End Using
     End Sub
@@ -107,7 +107,7 @@ Public Class Edit
         Dim db As Database = HostApplicationServices.WorkingDatabase
         Using trans As Transaction = db.TransactionManager.StartTransaction()
             Dim ent As Entity = trans.GetObject(id, OpenMode.ForWrite)
-            Dim matrix As Matrix3d = Matrix3d.Rotation(Utils.Ang2Rad(angle), Vector3d.ZAxis, basePt)
+            Dim matrix As Matrix3d = Matrix3d.Rotation(Rad2Ang(angle), Vector3d.ZAxis, basePt)
             ent.TransformBy(matrix)
             trans.Commit()
         End Using
@@ -286,7 +286,7 @@ Public Class Edit
         ' Example: Angle 90 with numObj 4 gives a 30° step and copies at 0, 30, 60 and 90. The
         ' first copy sits on the source, and with 360 the last one also lands there.
         For i As Integer = 0 To numObj - 1
-            Dim _ent As Entity = ent.GetTransformedCopy(Matrix3d.Rotation(Utils.Ang2Rad(_angle * i), Vector3d.ZAxis, cenPt))
+            Dim _ent As Entity = ent.GetTransformedCopy(Matrix3d.Rotation(Rad2Ang(_angle * i), Vector3d.ZAxis, cenPt))
             AppendEntity(_ent)
         Next
     End Sub
@@ -308,7 +308,7 @@ Public Class Edit
             ' Same spacing as the Entity overload. The source is only read, so it stays in place
             ' beside the copy at 0°.
             For i As Integer = 0 To numObj - 1
-                Dim _ent As Entity = ent.GetTransformedCopy(Matrix3d.Rotation(Utils.Ang2Rad(_angle * i), Vector3d.ZAxis, cenPt))
+                Dim _ent As Entity = ent.GetTransformedCopy(Matrix3d.Rotation(Rad2Ang(_angle * i), Vector3d.ZAxis, cenPt))
                 AppendEntity(_ent)
             Next
             trans.Commit()

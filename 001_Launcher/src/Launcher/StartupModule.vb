@@ -31,7 +31,7 @@ Namespace Launcher
         Public MainForm As Object = New Form1, SplashForm As Object = New Form2
 
         Public ThemeIndex, ThemeCount, BufferSize As Integer
-        Public LoginForm As Object = New Form3, AboutForm As Object = New Form9
+        Public LoginForm As Object = New Form3, AboutForm As Object = New AboutBox1
         Public SettingsForm As Object = New Form7
         Public ItemLimit As Integer
         ''' <summary>
@@ -70,6 +70,10 @@ Namespace Launcher
         ''' return means the copy failed.
         ''' </summary>
         Declare Function CopyFile Lib "kernel32" Alias "CopyFileA" (ByVal lpExistingFileName As String, ByVal lpNewFileName As String, ByVal bFailIfExists As Long) As Long
+
+        Sub Main()
+            Application.Run(MainForm)
+        End Sub
 
     End Module
 End Namespace

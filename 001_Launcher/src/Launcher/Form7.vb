@@ -1,0 +1,5 @@
+Namespace Launcher
+    Public Class Form7
+        Inherits System.Windows.Forms.Form
+    End Class
+End Namespace
