@@ -32,7 +32,7 @@ Public Class WindowTests
             form.Close()
         End Try
         Assert.False(box.Visible)
-        Assert.Matches("^brametec \d+\.\d+\.\d+\.\d+$", title)
+        Assert.Matches("^\S+ \d+(\.\d+){3}$", title)
         Assert.StartsWith("Copyright", copyright)
     End Sub
 

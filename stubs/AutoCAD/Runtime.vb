@@ -2,7 +2,6 @@
 ' only the members the plug-in calls are written, for the stand-in host in Host.vb.
 Namespace Autodesk.AutoCAD.Runtime
     Public Enum CommandFlags
-        Modal = 0
         Session = &H2000000
     End Enum
 
@@ -16,7 +15,7 @@ Namespace Autodesk.AutoCAD.Runtime
         Public ReadOnly Property Flags As CommandFlags
 
         Public Sub New(ByVal globalName As String)
-            Me.New(globalName, CommandFlags.Modal)
+            Me.New(globalName, Nothing)
         End Sub
 
         Public Sub New(ByVal globalName As String, ByVal flags As CommandFlags)
