@@ -58,11 +58,11 @@ Namespace Autodesk.AutoCAD.EditorInput
         Private view As New ViewTableRecord
 
         Public Function GetCurrentView() As ViewTableRecord
-            Return New ViewTableRecord With {.CenterPoint = view.CenterPoint, .Width = view.Width, .Height = view.Height}
+            Return view.Copy()
         End Function
 
         Public Sub SetCurrentView(ByVal value As ViewTableRecord)
-            view = New ViewTableRecord With {.CenterPoint = value.CenterPoint, .Width = value.Width, .Height = value.Height}
+            view = value.Copy()
         End Sub
 
         ' The stand-in runs no command of the host's own: it prints the command line it is given.

@@ -232,6 +232,10 @@ Namespace Autodesk.AutoCAD.DatabaseServices
         Public Property CenterPoint As Point2d
         Public Property Width As Double
         Public Property Height As Double
+
+        Friend Function Copy() As ViewTableRecord
+            Return CType(MemberwiseClone(), ViewTableRecord)
+        End Function
     End Class
 
     Public Class TransactionManager
