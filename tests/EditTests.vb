@@ -54,6 +54,9 @@ Public Class EditTests
         Edit.Erase(id)
         Edit.ArrayPolar(New Line(New Point3d(0, 0, 0), New Point3d(2, 0, 0)), New Point3d(0, 0, 0), 4, 90)
         Assert.Equal({"0,0 2,0", "0,0 1.732,1", "0,0 1,1.732", "0,0 0,2"}, ModelSpaceLines().Skip(6))
+        Edit.ArrayPolar(New Line(New Point3d(0, 0, 0), New Point3d(2, 0, 0)), New Point3d(0, 0, 0), 4, 360)
+        Edit.ArrayPolar(AddLine(0, 0, 3, 0), New Point3d(0, 0, 0), 4, -360)
+        Assert.Equal({"0,0 2,0", "0,0 0,2", "0,0 -2,0", "0,0 0,-2", "0,0 3,0", "0,0 3,0", "0,0 0,-3", "0,0 -3,0", "0,0 0,3"}, ModelSpaceLines().Skip(10))
     End Sub
 
     <Fact>

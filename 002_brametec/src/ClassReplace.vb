@@ -54,6 +54,7 @@ Public Class ClassReplace
             ' path.
             db.CloseInput(True)
         Catch ex As System.Exception
+            db.Dispose()
             Return Nothing
         End Try
 
@@ -70,6 +71,7 @@ Public Class ClassReplace
                 db.Attdia = False
                 countnum = countNums(0) + countNums(1) + countNums(2) - countnum
             Catch ex As System.Exception
+                db.Dispose()
                 Return False
             End Try
         Else

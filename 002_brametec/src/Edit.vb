@@ -281,10 +281,11 @@ Public Class Edit
     ''' <remarks></remarks>
     Public Shared Sub ArrayPolar(ByVal ent As Entity, ByVal cenPt As Point3d, ByVal numObj As Integer, ByVal Angle As Double)
         '新对象相对于原对象所旋转的角度
-        Dim _angle As Double = Angle / (numObj - 1)
+        Dim _angle As Double = Angle / If(Math.Abs(Angle) = 360, numObj, numObj - 1)
         ' The step spreads copies from 0° to Angle inclusive, so numObj must be at least 2.
         ' Example: Angle 90 with numObj 4 gives a 30° step and copies at 0, 30, 60 and 90. The
-        ' first copy sits on the source, and with 360 the last one also lands there.
+        ' first copy sits on the source. A full circle of 360° has numObj equal steps instead, so
+        ' the last copy does not land on the first.
         For i As Integer = 0 To numObj - 1
             Dim _ent As Entity = ent.GetTransformedCopy(Matrix3d.Rotation(Rad2Ang(_angle * i), Vector3d.ZAxis, cenPt))
             AppendEntity(_ent)
@@ -301,7 +302,7 @@ Public Class Edit
     ''' <remarks></remarks>
     Public Shared Sub ArrayPolar(ByVal id As ObjectId, ByVal cenPt As Point3d, ByVal numObj As Integer, ByVal Angle As Double)
         '新对象相对于原对象所旋转的角度
-        Dim _angle As Double = Angle / (numObj - 1)
+        Dim _angle As Double = Angle / If(Math.Abs(Angle) = 360, numObj, numObj - 1)
         Dim db As Database = HostApplicationServices.WorkingDatabase
         Using trans As Transaction = db.TransactionManager.StartTransaction()
             Dim ent As Entity = trans.GetObject(id, OpenMode.ForRead)

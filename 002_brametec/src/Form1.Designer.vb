@@ -20,12 +20,12 @@ Partial Class Form1
     Private items As String()
     Private text5 As String
 
-    Public Declare Function GetTickCount Lib "kernel32" () As Long
-    Private Declare Sub Sleep Lib "kernel32" (ByVal milliseconds As Long)
+    Public Declare Function GetTickCount Lib "kernel32" () As Integer
+    Private Declare Sub Sleep Lib "kernel32" (ByVal milliseconds As Integer)
     Private Declare Function GetDesktopWindow Lib "user32" () As Integer
     Private Declare Function GetWindow Lib "user32" (ByVal hwnd As Integer, ByVal command As Integer) As Integer
     Private Declare Function GetWindowText Lib "user32" Alias "GetWindowTextA" (ByVal hwnd As Integer, ByVal text As String, ByVal maxCount As Integer) As Integer
-    Private Declare Function CloseWindow Lib "user32" (ByVal hwnd As Long) As Long
+    Private Declare Function CloseWindow Lib "user32" (ByVal hwnd As Integer) As Integer
     Private Declare Function GetWindowTextLength Lib "user32" Alias "GetWindowTextLengthA" (ByVal hwnd As IntPtr) As Integer
     Public Declare Function GetForegroundWindow Lib "user32" () As Integer
 

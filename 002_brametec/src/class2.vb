@@ -40,7 +40,9 @@ Public Class class2
 
         'Get the current view
         Dim acView As Autodesk.AutoCAD.Geometry.Point2d
-        acView = acDoc.Editor.GetCurrentView().CenterPoint
+        Using acCurView As Autodesk.AutoCAD.DatabaseServices.ViewTableRecord = acDoc.Editor.GetCurrentView()
+            acView = acCurView.CenterPoint
+        End Using
 
         'Run the ZOOM command with the Extents option
         acDoc.Editor.Command("_.ZOOM", "_E")

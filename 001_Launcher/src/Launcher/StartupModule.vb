@@ -64,12 +64,12 @@ Namespace Launcher
         ''' <summary>
         ''' ShellExecuteA takes ANSI strings, and a return of 32 or less signals failure.
         ''' </summary>
-        Declare Function ShellExecute Lib "Shell32.dll" Alias "ShellExecuteA" (ByVal hwnd As Long, ByVal lpOperation As String, ByVal lpFile As String, ByVal lpParameters As String, ByVal lpDirectory As String, ByVal nShowCmd As Long) As Long
+        Declare Function ShellExecute Lib "Shell32.dll" Alias "ShellExecuteA" (ByVal hwnd As IntPtr, ByVal lpOperation As String, ByVal lpFile As String, ByVal lpParameters As String, ByVal lpDirectory As String, ByVal nShowCmd As Integer) As Integer
         ''' <summary>
         ''' A nonzero bFailIfExists makes the copy fail when the target already exists, and a zero
         ''' return means the copy failed.
         ''' </summary>
-        Declare Function CopyFile Lib "kernel32" Alias "CopyFileA" (ByVal lpExistingFileName As String, ByVal lpNewFileName As String, ByVal bFailIfExists As Long) As Long
+        Declare Function CopyFile Lib "kernel32" Alias "CopyFileA" (ByVal lpExistingFileName As String, ByVal lpNewFileName As String, ByVal bFailIfExists As Integer) As Integer
 
         Sub Main()
             Application.Run(MainForm)
