@@ -91,7 +91,7 @@ Public Class Edit
         Using _ent As Entity = ent
             ' Per the remarks, angle is in degrees and is converted before use. Rotation is about
             ' the Z axis through basePt, so it acts in the XY plane.
-            Dim matrix As Matrix3d = Matrix3d.Rotation(Rad2Ang(angle), Vector3d.ZAxis, basePt)
+            Dim matrix As Matrix3d = Matrix3d.Rotation(Ang2Rad(angle), Vector3d.ZAxis, basePt)
             _ent.TransformBy(matrix)
         End Using
     End Sub
@@ -107,7 +107,7 @@ Public Class Edit
         Dim db As Database = HostApplicationServices.WorkingDatabase
         Using trans As Transaction = db.TransactionManager.StartTransaction()
             Dim ent As Entity = trans.GetObject(id, OpenMode.ForWrite)
-            Dim matrix As Matrix3d = Matrix3d.Rotation(Rad2Ang(angle), Vector3d.ZAxis, basePt)
+            Dim matrix As Matrix3d = Matrix3d.Rotation(Ang2Rad(angle), Vector3d.ZAxis, basePt)
             ent.TransformBy(matrix)
             trans.Commit()
         End Using
@@ -287,7 +287,7 @@ Public Class Edit
         ' first copy sits on the source. A full circle of 360° has numObj equal steps instead, so
         ' the last copy does not land on the first.
         For i As Integer = 0 To numObj - 1
-            Dim _ent As Entity = ent.GetTransformedCopy(Matrix3d.Rotation(Rad2Ang(_angle * i), Vector3d.ZAxis, cenPt))
+            Dim _ent As Entity = ent.GetTransformedCopy(Matrix3d.Rotation(Ang2Rad(_angle * i), Vector3d.ZAxis, cenPt))
             AppendEntity(_ent)
         Next
     End Sub
@@ -309,7 +309,7 @@ Public Class Edit
             ' Same spacing as the Entity overload. The source is only read, so it stays in place
             ' beside the copy at 0°.
             For i As Integer = 0 To numObj - 1
-                Dim _ent As Entity = ent.GetTransformedCopy(Matrix3d.Rotation(Rad2Ang(_angle * i), Vector3d.ZAxis, cenPt))
+                Dim _ent As Entity = ent.GetTransformedCopy(Matrix3d.Rotation(Ang2Rad(_angle * i), Vector3d.ZAxis, cenPt))
                 AppendEntity(_ent)
             Next
             trans.Commit()
@@ -351,7 +351,7 @@ Public Class Edit
     ''' <param name="angle">角度</param>
     ''' <returns>弧度(Double)</returns>
     ''' <remarks></remarks>
-    Public Shared Function Rad2Ang(ByVal angle As Double) As Double
+    Public Shared Function Ang2Rad(ByVal angle As Double) As Double
         ' Takes degrees and returns radians: 90 gives π/2.
         Return angle / 180 * Math.PI
     End Function
