@@ -9,7 +9,7 @@ Public Class class2
     ''' <summary>
     ''' Fits the current view to the window from pMin to pMax; only their X and Y are read.
     ''' </summary>
-    Public Sub Zoom(ByVal pMin As Autodesk.AutoCAD.Geometry.Point3d, ByVal pMax As Autodesk.AutoCAD.Geometry.Point3d, ByVal pCenter As Autodesk.AutoCAD.Geometry.Point3d, ByVal ByValdFactor As Double)
+    Public Sub Zoom(ByVal pMin As Autodesk.AutoCAD.Geometry.Point3d, ByVal pMax As Autodesk.AutoCAD.Geometry.Point3d, ByVal pCenter As Autodesk.AutoCAD.Geometry.Point3d, ByVal dFactor As Double)
         ' Get the current document and database
         Dim acDoc As Autodesk.AutoCAD.ApplicationServices.Document = Autodesk.AutoCAD.ApplicationServices.Application.DocumentManager.MdiActiveDocument
         Dim acCurDb As Autodesk.AutoCAD.DatabaseServices.Database = acDoc.Database
