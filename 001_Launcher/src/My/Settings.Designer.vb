@@ -9,17 +9,13 @@ Namespace My
     Partial Friend NotInheritable Class MySettings
         Inherits Global.System.Configuration.ApplicationSettingsBase
         
-        Private Shared defaultInstance As MySettings = CType(RegisterInstance(New MySettings()), MySettings)
+        Private Shared defaultInstance As MySettings = CType(Global.System.Configuration.ApplicationSettingsBase.Synchronized(New MySettings()), MySettings)
         
         Public Shared ReadOnly Property [Default]() As MySettings
             Get
                 Return Nothing
             End Get
         End Property
-
-        Friend Shared Function RegisterInstance(ByVal o As Object) As Object
-            Return Nothing
-        End Function
     End Class
 End Namespace
 
