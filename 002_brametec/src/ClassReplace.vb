@@ -186,18 +186,16 @@ Public Class ClassReplace
         Dim span As String = ""
         If doReplace = True Then
             Dim i As Integer = 0
-            Dim listOld As List(Of String) = listTextOld
-            Dim listNew As List(Of String) = listTextNew
 
             '替换字符
-            Dim count As Integer = listOld.Count
+            Dim count As Integer = listTextOld.Count
             Do Until (i >= count)
-                span = listOld.Item(i)
+                span = listTextOld.Item(i)
                 If text.Contains(span) Then
                     If Not span = "" Then
                         flag = True
                         counts(0) = counts(0) + 1
-                        text = text.Replace(span, listNew.Item(i))
+                        text = text.Replace(span, listTextNew.Item(i))
                     End If
                 End If
                 i = i + 1
@@ -205,13 +203,11 @@ Public Class ClassReplace
 
         Else
             Dim i As Integer = 0
-            Dim list As List(Of String)
 
-            list = listTextOld
             '统计字符
-            Dim count As Integer = list.Count
+            Dim count As Integer = listTextOld.Count
             Do Until (i >= count)
-                span = list.Item(i)
+                span = listTextOld.Item(i)
                 If text.Contains(span) Then
                     If Not span = "" Then
                         flag = True
